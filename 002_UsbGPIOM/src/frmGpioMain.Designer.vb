@@ -1,0 +1,40 @@
+Partial Class frmGpioMain
+    Inherits System.Windows.Forms.Form
+    Public WithEvents _lblPt_3 As System.Windows.Forms.Label
+    Public WithEvents _LblOMsk_3 As System.Windows.Forms.Label
+    Public WithEvents _LblOMsk_2 As System.Windows.Forms.Label
+    Public WithEvents _LblOMsk_1 As System.Windows.Forms.Label
+    Public WithEvents lblConf As System.Windows.Forms.Label
+    Public WithEvents Label3 As System.Windows.Forms.Label
+    Public WithEvents Label1 As System.Windows.Forms.Label
+    Public WithEvents _lblInp_7 As System.Windows.Forms.Label
+    Public WithEvents _lblInp_6 As System.Windows.Forms.Label
+    Public WithEvents _lblInp_5 As System.Windows.Forms.Label
+    Public WithEvents _lblInp_4 As System.Windows.Forms.Label
+    Public WithEvents _lblInp_3 As System.Windows.Forms.Label
+    Public WithEvents _lblInp_2 As System.Windows.Forms.Label
+    Public WithEvents _lblInp_1 As System.Windows.Forms.Label
+    Public WithEvents _lblInp_0 As System.Windows.Forms.Label
+    Public WithEvents _LblOMsk_0 As System.Windows.Forms.Label
+    Public WithEvents _lblOrder_3 As System.Windows.Forms.Label
+    Public WithEvents _lblOrder_2 As System.Windows.Forms.Label
+    Public WithEvents _lblOrder_1 As System.Windows.Forms.Label
+    Public WithEvents _lblOut_7 As System.Windows.Forms.Label
+    Public WithEvents _lblOut_6 As System.Windows.Forms.Label
+    Public WithEvents _lblOut_5 As System.Windows.Forms.Label
+    Public WithEvents _lblOut_4 As System.Windows.Forms.Label
+    Public WithEvents _lblOut_3 As System.Windows.Forms.Label
+    Public WithEvents _lblOut_2 As System.Windows.Forms.Label
+    Public WithEvents _lblOut_1 As System.Windows.Forms.Label
+    Public WithEvents _lblOrder_0 As System.Windows.Forms.Label
+    Public WithEvents _lblOut_0 As System.Windows.Forms.Label
+    Public WithEvents LblOMsk As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Line2 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents lblION As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents lblInp As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents lblOrder As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents lblOut As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents lblPt As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents optPort As Microsoft.VisualBasic.Compatibility.VB6.RadioButtonArray
+    Public WithEvents txtLev As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+End Class
