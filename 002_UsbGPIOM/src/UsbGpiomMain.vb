@@ -31,8 +31,8 @@ Module UsbGpiomMain
         FrmWidth = frmGpioMain.Width
         FrmHeight = frmGpioMain.Height
 
-        frmGpioMain.Show()
         Call frmGpioMainInit()
+        frmGpioMain.Show()
 
         ' The saved position is applied only after frmGpioMainInit has loaded it. If the settings
         ' file failed to load, the window goes to 0,0.
