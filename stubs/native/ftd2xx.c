@@ -176,6 +176,11 @@ static void command(const char *c, int len)
     }
 }
 
+static int is_open(int handle)
+{
+    return handle == BOARD_HANDLE && opened;
+}
+
 int FT_OpenEx(const char *arg, int flags, int *handle)
 {
     if (getenv("FTD2XX_NO_BOARD") || flags != OPEN_BY_DESCRIPTION || strcmp(arg, BOARD_DESCRIPTION))
@@ -189,12 +194,12 @@ int FT_SetTimeouts(int handle, int read_timeout, int write_timeout)
 {
     (void)read_timeout;
     (void)write_timeout;
-    return handle == BOARD_HANDLE && opened ? FT_OK : FT_INVALID_HANDLE;
+    return is_open(handle) ? FT_OK : FT_INVALID_HANDLE;
 }
 
 int FT_Purge(int handle, int mask)
 {
-    if (handle != BOARD_HANDLE || !opened) return FT_INVALID_HANDLE;
+    if (!is_open(handle)) return FT_INVALID_HANDLE;
     if (mask & 1) rxlen = 0;
     if (mask & 2) linelen = 0;
     return FT_OK;
@@ -202,7 +207,7 @@ int FT_Purge(int handle, int mask)
 
 int FT_Close(int handle)
 {
-    if (handle != BOARD_HANDLE || !opened) return FT_INVALID_HANDLE;
+    if (!is_open(handle)) return FT_INVALID_HANDLE;
     opened = 0;
     return FT_OK;
 }
@@ -210,7 +215,7 @@ int FT_Close(int handle)
 int FT_Write(int handle, const char *buffer, int size, int *written)
 {
     int i;
-    if (handle != BOARD_HANDLE || !opened) return FT_INVALID_HANDLE;
+    if (!is_open(handle)) return FT_INVALID_HANDLE;
     catch_up();
     for (i = 0; i < size; i++) {
         if (buffer[i] == '\r') {
@@ -227,7 +232,7 @@ int FT_Write(int handle, const char *buffer, int size, int *written)
 
 int FT_GetQueueStatus(int handle, int *rx_bytes)
 {
-    if (handle != BOARD_HANDLE || !opened) return FT_INVALID_HANDLE;
+    if (!is_open(handle)) return FT_INVALID_HANDLE;
     catch_up();
     *rx_bytes = rxlen;
     return FT_OK;
@@ -236,7 +241,7 @@ int FT_GetQueueStatus(int handle, int *rx_bytes)
 int FT_Read(int handle, char *buffer, int size, int *read)
 {
     int n;
-    if (handle != BOARD_HANDLE || !opened) return FT_INVALID_HANDLE;
+    if (!is_open(handle)) return FT_INVALID_HANDLE;
     catch_up();
     n = size < rxlen ? size : rxlen;
     memcpy(buffer, rx, n);
