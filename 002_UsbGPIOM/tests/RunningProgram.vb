@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Reflection
 Imports System.Threading
 Imports Xunit.Abstractions
 Imports Xunit.Sdk
@@ -25,12 +26,18 @@ Public Class RunningProgram
         Dim mainThread As New Thread(AddressOf UsbGpiomMain.Main) With {.IsBackground = True}
         mainThread.SetApartmentState(ApartmentState.STA)
         mainThread.Start()
-        If Not WaitFor(Function() Application.OpenForms.Count > 0, 30) Then Throw New TimeoutException("The window did not open.")
+        ' Until the window has its handle, Mono runs an Invoke on the caller's thread.
+        If Not WaitFor(Function() Application.OpenForms.Count > 0 AndAlso Application.OpenForms(0).IsHandleCreated, 30) Then Throw New TimeoutException("The window did not open.")
         Form = CType(Application.OpenForms(0), frmGpioMain)
-        ' An Invoke is answered once Main pumps messages, that is, from its loop after the start.
-        OnForm(Sub()
-               End Sub)
+        ' The start is over only when an Invoke is answered from Main's own loop, past Show and the saved position.
+        If Not WaitFor(Function() OnForm(AddressOf InMainLoop)) Then Throw New TimeoutException("Sub Main did not reach its loop.")
     End Sub
+
+    Private Shared Function InMainLoop() As Boolean
+        Dim callers As List(Of MethodBase) = New StackTrace().GetFrames().Select(Function(f) f.GetMethod()).ToList()
+        Dim pump As Integer = callers.FindLastIndex(Function(m) m.Name = "DoEvents")
+        Return pump >= 0 AndAlso callers(pump + 1).DeclaringType Is GetType(UsbGpiomMain)
+    End Function
 
     Public Sub OnForm(ByVal action As Action)
         Form.Invoke(action)
