@@ -332,13 +332,14 @@ Module USB_GPIO
         flg = UsbSndGetRep(s, 0)
     End Sub
     ''' <summary>
-    ''' Clears pending input and sends Cm without waiting for a reply.
+    ''' Clears pending input, up to the 300-character read buffer, and sends Cm without waiting
+    ''' for a reply.
     ''' </summary>
     Public Sub SndCommand(ByVal Cm As String)
         If (OpenFlg = False) Then Exit Sub
         flg = FT_GetQueueStatus(TargHandle, RxBytes)
         If (RxBytes <> 0) Then
-            flg = FT_Read(TargHandle, strReadBuffer.Value, RxBytes, BytesRead)
+            flg = FT_Read(TargHandle, strReadBuffer.Value, Math.Min(RxBytes, Len(strReadBuffer.Value)), BytesRead)
         End If
         strReadBuffer.Value = ""
         USB_Write(Cm, 0)
@@ -400,10 +401,11 @@ Module USB_GPIO
         ' 3156 this overflows a Short.
         tout = tout * 10 + 1200
         For n = 0 To 2
-            ' Drops stale input first so the next reply belongs to this command.
+            ' Drops stale input first, up to the read buffer's 300 characters, so the next reply
+            ' belongs to this command.
             flg = FT_GetQueueStatus(TargHandle, RxBytes)
             If (RxBytes <> 0) Then
-                flg = FT_Read(TargHandle, strReadBuffer.Value, RxBytes, BytesRead)
+                flg = FT_Read(TargHandle, strReadBuffer.Value, Math.Min(RxBytes, Len(strReadBuffer.Value)), BytesRead)
             End If
             USB_Write(Cm, 0)
             er = UsbGetRep(tout)
@@ -439,7 +441,7 @@ Module USB_GPIO
             gRcv = ""
             strReadBuffer.Value = ""
             Do While RxBytes <> 0
-                er = FT_Read(TargHandle, strReadBuffer.Value, RxBytes, BytesRead)
+                er = FT_Read(TargHandle, strReadBuffer.Value, Math.Min(RxBytes, Len(strReadBuffer.Value)), BytesRead)
                 ' Status 4 (FT_IO_ERROR) is accepted like FT_OK, so the bytes read are still used.
                 If er = 0 Or er = 4 Then
                     If BytesRead > 0 Then
@@ -475,8 +477,8 @@ Module USB_GPIO
     End Function
 
     ''' <summary>
-    ''' Sends "Z", waits 100 ms, then throws away whatever came back, leaving the receive queue
-    ''' empty.
+    ''' Sends "Z", waits 100 ms, then throws away whatever came back, up to the 300-character read
+    ''' buffer.
     ''' </summary>
     Public Sub MyConCommInit()
         Dim er As Short
@@ -491,7 +493,7 @@ Module USB_GPIO
 
         er = FT_GetQueueStatus(TargHandle, RxBytes)
         If (RxBytes <> 0) Then
-            er = FT_Read(TargHandle, strReadBuffer.Value, RxBytes, BytesRead)
+            er = FT_Read(TargHandle, strReadBuffer.Value, Math.Min(RxBytes, Len(strReadBuffer.Value)), BytesRead)
         End If
         strReadBuffer.Value = ""
     End Sub

@@ -201,6 +201,19 @@ Public Class ProgramTests
         Assert.Equal({"1", "0", ".00", ".00"}, shown)
     End Sub
 
+    <Fact>
+    Public Sub ReadingAReplyAsksTheDriverForNoMoreThanTheBufferHolds()
+        Dim text As String = New String("A"c, 250)
+        Dim read As Object() = Program.OnForm(Function()
+                                                  SendGpib(1, text)
+                                                  ' Two replies of 254 characters and their CRs wait: 508 bytes for a 300-character buffer.
+                                                  USB_Write("GR01", 0) : USB_Write("GR01", 0)
+                                                  Dim er As Short = UsbGetRep(1000)
+                                                  Return {er, gRcv, BytesRead}
+                                              End Function)
+        Assert.Equal(New Object() {0S, "GR:" & text, 300}, read)
+    End Sub
+
 #End Region
 
     Private Function Status() As String
