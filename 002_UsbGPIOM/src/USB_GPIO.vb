@@ -422,15 +422,14 @@ Module USB_GPIO
 
     ''' <summary>
     ''' Polls until a CR or LF arrives or wt_tim ms pass. Returns 0 with the line in gRcv, or -1 on
-    ''' timeout or when the board is not open. Characters after the terminator in the same read are
-    ''' dropped.
+    ''' timeout, a read error or when the board is not open. Characters after the terminator in the
+    ''' same read are dropped.
     ''' </summary>
     Public Function UsbGetRep(ByVal wt_tim As Short) As Short
         Dim n, er As Short
         Dim wtimeout As Integer
         Dim rcvc As String
         Dim i As Object
-        Dim FatalTimeout As Boolean
         If OpenFlg = False Then UsbGetRep = -1 : Exit Function
         flTimedout = False
         flFatalError = False
@@ -465,6 +464,7 @@ Module USB_GPIO
                     End If
                 Else
                     flFatalError = True
+                    Exit Do
                 End If
                 If n = 0 Then Exit Do
                 Call WaitH(50)
@@ -472,7 +472,7 @@ Module USB_GPIO
             Loop
             If n = 0 Then Exit Do
             If (GetTickCount() - wtimeout) >= wt_tim Then flTimedout = True
-        Loop While (flTimedout = False And FatalTimeout = False)
+        Loop While (flTimedout = False And flFatalError = False)
         UsbGetRep = n
     End Function
 

@@ -214,6 +214,26 @@ Public Class ProgramTests
         Assert.Equal(New Object() {0S, "GR:" & text, 300}, read)
     End Sub
 
+    <Fact>
+    Public Sub ReadErrorWithBytesQueuedEndsTheWaitAsAnError()
+        ' The board's handle fails while a reply is still queued, as when it is pulled out.
+        Dim waiting As IAsyncResult = Form.BeginInvoke(New Func(Of Object())(Function()
+                                                                                  USB_Write("GI", 0)
+                                                                                  flg = FT_GetQueueStatus(TargHandle, RxBytes)
+                                                                                  flg = FT_Close(TargHandle)
+                                                                                  Dim er As Short = UsbGetRep(10000)
+                                                                                  Dim fatal As Boolean = flFatalError
+                                                                                  USB_Open()
+                                                                                  Return {er, fatal}
+                                                                              End Function))
+        Dim ended As Boolean = waiting.AsyncWaitHandle.WaitOne(5000)
+        ' The error ends the 10 s wait at once; a wait still going is let go by opening the board again.
+        If Not ended Then USB_Open()
+        Dim result As Object() = CType(Form.EndInvoke(waiting), Object())
+        Assert.True(ended)
+        Assert.Equal(New Object() {-1S, True}, result)
+    End Sub
+
 #End Region
 
     Private Function Status() As String
