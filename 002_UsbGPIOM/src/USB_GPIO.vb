@@ -181,7 +181,7 @@ Module USB_GPIO
         OutTbl(GetOutTblNo(PT)) = DT
     End Sub
     Public Function PortQinp(ByRef PT As Short) As Short
-        flg = UsbSndGetRep("EO" & Hex(PT), 0)
+        flg = UsbSndGetRep("EO" & Right("0" & Hex(PT), 2), 0)
         ' The port byte is read from chars 4-5 of the reply.
         PortQinp = Val("&H" & Mid(gRcv, 4, 2))
     End Function
