@@ -148,7 +148,7 @@ SetINIMsend:
 
         With frmGpioMain
             Dim Ret As Short
-            If n < 6 Then
+            If n <= ClickSnd2 Then
                 ' Flag 1 plays the sound asynchronously, so this call returns without waiting for
                 ' playback to finish.
                 Ret = sndPlaySound(DirData & SndFileName & ".wav", 1) '非同期でも再生休止後に次のサウンドを鳴
