@@ -110,8 +110,7 @@ Module USB_GPIO
             USB_Close()
             Exit Sub
         End If
-        ' Mask 3 purges both receive and transmit.
-        If (FT_Purge(TargHandle, 3) <> FT_OK) Then
+        If (FT_Purge(TargHandle, FT_PURGE_RX Or FT_PURGE_TX) <> FT_OK) Then
             DspErrMs("Buff Reset Failed")
             USB_Close()
             Exit Sub
@@ -248,7 +247,7 @@ Module USB_GPIO
         GetOutTblNo = 0
         If ((PT And 15) < 8) Then
             If (PT < 56) Then
-                GetOutTblNo = CShort((PT \ 16) * 8 + (PT And 15))
+                GetOutTblNo = (PT \ 16) * 8 + (PT And 15)
             End If
         End If
     End Function
@@ -441,8 +440,8 @@ Module USB_GPIO
             strReadBuffer.Value = ""
             Do While RxBytes <> 0
                 er = FT_Read(TargHandle, strReadBuffer.Value, Math.Min(RxBytes, Len(strReadBuffer.Value)), BytesRead)
-                ' Status 4 (FT_IO_ERROR) is accepted like FT_OK, so the bytes read are still used.
-                If er = 0 Or er = 4 Then
+                ' FT_IO_ERROR is accepted like FT_OK, so the bytes read are still used.
+                If er = FT_OK Or er = FT_IO_ERROR Then
                     If BytesRead > 0 Then
                         For i = 1 To BytesRead
                             rcvc = Mid(strReadBuffer.Value, i, 1)

@@ -245,7 +245,7 @@ Partial Friend Class frmGpioMain
             Next N
         End If
 
-        Call PlaySound(5)
+        Call PlaySound(ClickSnd)
 
     End Sub
     '------------------------------------------------------------------
@@ -272,7 +272,7 @@ Partial Friend Class frmGpioMain
         If CloseF = 0 Then
             ' Only bits 4 and 5 of PTiom are kept, so ports 0-3 are polled. For example, &H20
             ' sends "FB20".
-            port = (PTiom And CShort(16 + 32))
+            port = PTiom And (16 + 32)
             rc = UsbSndGetRep("FB" & VB.Right("0" & Hex(port), 2), 0)
             '
             If rc = 0 Then
@@ -298,18 +298,18 @@ Partial Friend Class frmGpioMain
         ' The reply carries the port number as one hex digit at character 3. From character 6 come
         ' 8 output bytes, then 8 input bytes, each as two hex digits, so a full reply needs 37
         ' characters.
-        PT = CShort(Val("&H" & Mid(r, 3, 1)))
+        PT = Val("&H" & Mid(r, 3, 1))
         baseIdx = PT * 8
         pos = 0
         For N = 0 To 7
             ' Outputs are kept per port at PT * 8, so other ports' output bytes stay as last read.
             ' Inputs are overwritten for whichever port replied.
-            OutTbl(baseIdx + N) = CShort(Val("&H" & Mid(r, 6 + pos, 2)))
+            OutTbl(baseIdx + N) = Val("&H" & Mid(r, 6 + pos, 2))
             pos = pos + 2
         Next
         '
         For N = 0 To 7
-            BlkInTbl(N) = CShort(Val("&H" & Mid(r, 6 + pos, 2)))
+            BlkInTbl(N) = Val("&H" & Mid(r, 6 + pos, 2))
             pos = pos + 2
         Next
 
@@ -403,7 +403,7 @@ Partial Friend Class frmGpioMain
             Else
                 BitOff(PTiom Or Index, w \ 2)
             End If
-            Call PlaySound(5)
+            Call PlaySound(ClickSnd)
         End If
 
     End Sub
@@ -465,7 +465,7 @@ Partial Friend Class frmGpioMain
         TimIOM.Enabled = False
         ConFlg = 0
         Me.Controls("lblConf").BackColor = System.Drawing.ColorTranslator.FromOle(&H8080FF)
-        Me.Controls("lblConf").Text = "               Comm Off"
+        Me.Controls("lblConf").Text = spn & "Comm Off"
         '
         For N = 0 To 7
             lblOut(N).Enabled = False
