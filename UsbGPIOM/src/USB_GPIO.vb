@@ -212,8 +212,6 @@ Module USB_GPIO
         WaitH(10)
     End Sub
     Public Sub GetStatus()
-        Dim s As String
-        s = ""
         flg = UsbSndGetRep("FC", 0)
         ' The last two reply characters are read as hex.
         ExtIoF = Val("&H" & Right(gRcv, 2))
@@ -227,11 +225,10 @@ Module USB_GPIO
     ''' </summary>
     Public Sub GetIOblockData(ByRef pn As Short, ByRef dary() As Short)
         Dim er As Short
-        Dim i, j As Short
+        Dim i As Short
         ' Only bits 4 and 5 are kept, so the block number is 0, 16, 32 or 48.
         pn = pn And 48
         er = UsbSndGetRep("FB" & Right("00" & Hex(pn), 2), 0)
-        j = Val("&H" & Mid(gRcv, 3, 2))
         i = 0
         For er = 0 To 15
             dary(er) = Val("&H" & Mid(gRcv, 6 + i, 2))

@@ -53,8 +53,6 @@ Partial Friend Class frmGpioMain
     '       フォーム  クローズ
     '------------------------------------------------------------------
     Private Sub frmGpioMain_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Dim Cancel As Boolean = eventArgs.Cancel
-        Dim UnloadMode As System.Windows.Forms.CloseReason = eventArgs.CloseReason
         IoFrmTop = Me.Top
         IoFrmLeft = Me.Left
         frmGpioMainSave()
@@ -62,8 +60,6 @@ Partial Friend Class frmGpioMain
         If CloseF = 0 Then
             USB_Close()
         End If
-
-        eventArgs.Cancel = Cancel
     End Sub
     Private Sub frmGpioMain_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
@@ -291,8 +287,7 @@ Partial Friend Class frmGpioMain
     '
     '------------------------------------------------------------------
     Public Sub ReformIOB(ByRef r As String, ByRef PT As Short)
-        Dim N, M As Short
-        Dim LWRK As String
+        Dim N As Short
         Dim baseIdx, pos As Short
 
         ' The reply carries the port number as one hex digit at character 3. From character 6 come
@@ -359,8 +354,6 @@ Partial Friend Class frmGpioMain
     '
     '------------------------------------------------------------------
     Private Sub lblOut_MouseDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles lblOut.MouseDown
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
         Dim X As Single = VB6.PixelsToTwipsX(eventArgs.X)
         Dim Y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
         Dim cellSize As Single
@@ -368,8 +361,6 @@ Partial Friend Class frmGpioMain
         Dim posX, posY As Single
         Dim Index As Short = lblOut.GetIndex(eventSender)
         Dim strvalue As String
-
-        Dim MAT(16) As Byte
 
         Dim w, h, cw, ch As Single
         cellSize = 152
@@ -622,9 +613,8 @@ SUB_END:
         Dim PULTIM As Short
         Dim BITADR, BITN As Short
         Dim asndwk As String
-        Dim Status As Short
         Dim rc As Short
-        Dim Width, Period As Single
+        Dim Width As Single
         '
         TimIOM.Enabled = False
         lblStat2.Text = ""
