@@ -5,13 +5,8 @@ Option Explicit On
 Partial Friend Class frmGpioMain
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' DebuggerNonUserCode makes the debugger step over this constructor by default.
-    ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()> _
     Public Sub New()
-        ' Every WithEvents field below is Nothing until InitializeComponent runs, so no control
-        ' may be touched before this call.
         MyBase.New()
         InitializeComponent()
     End Sub
@@ -19,29 +14,17 @@ Partial Friend Class frmGpioMain
     'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal Disposing As Boolean)
-        ' Disposing is False when called from a finalizer, where other managed objects may already
-        ' be finalized, so the container is only disposed on an explicit Dispose.
         If Disposing Then
             If Not components Is Nothing Then
                 components.Dispose()
             End If
         End If
-        ' This runs on both paths so the base form always releases its own window and handle, even
-        ' when components is Nothing.
         MyBase.Dispose(Disposing)
     End Sub
 
     'Windows フォーム デザイナで必要です。
     Private components As System.ComponentModel.IContainer
-    ''' <summary>
-    ''' Because the class is Friend, these Public fields are still reachable only from within this
-    ''' assembly.
-    ''' </summary>
     Public ToolTip1 As System.Windows.Forms.ToolTip
-    ''' <summary>
-    ''' WithEvents rebinds the Handles-clause handlers whenever the field is reassigned, so a
-    ''' replacement control keeps its event wiring.
-    ''' </summary>
     Public WithEvents txtWidTime As System.Windows.Forms.TextBox
     Public WithEvents cmbPoleWidth As System.Windows.Forms.ComboBox
     Public WithEvents txtBitAdrWidth As System.Windows.Forms.TextBox
@@ -62,20 +45,11 @@ Partial Friend Class frmGpioMain
     Public WithEvents _txtLev_0 As System.Windows.Forms.TextBox
     Public WithEvents txtFreq As System.Windows.Forms.TextBox
     Public WithEvents cmbGpAdr As System.Windows.Forms.ComboBox
-    ''' <summary>
-    ''' WithEvents lets Handles clauses bind to these fields. Assigning a different control to one
-    ''' of them moves the handlers to the new control. Setting one to Nothing leaves its handlers
-    ''' unhooked.
-    ''' </summary>
     Public WithEvents cmdGpInit As System.Windows.Forms.Button
     Public WithEvents cmdGpRcv As System.Windows.Forms.Button
     Public WithEvents cmdGpSnd As System.Windows.Forms.Button
     Public WithEvents txtGpRcv As System.Windows.Forms.TextBox
     Public WithEvents txtGpSnd As System.Windows.Forms.TextBox
-    ''' <summary>
-    ''' When these four buttons share a parent container, checking one unchecks the others, so at
-    ''' most one port is selected at a time.
-    ''' </summary>
     Public WithEvents _optPort_3 As System.Windows.Forms.RadioButton
     Public WithEvents _optPort_2 As System.Windows.Forms.RadioButton
     Public WithEvents _optPort_1 As System.Windows.Forms.RadioButton
@@ -83,12 +57,6 @@ Partial Friend Class frmGpioMain
     Public WithEvents cmdOutClr As System.Windows.Forms.Button
     Public WithEvents cmdClose As System.Windows.Forms.Button
     Public WithEvents cmdOpen As System.Windows.Forms.Button
-    ''' <summary>
-    ''' This is the Windows Forms timer, so its Tick handler runs on the UI thread. The handler can
-    ''' write to the labels directly without Invoke, but a slow device read inside it freezes the
-    ''' window until it returns. A tick that comes due while the handler is still running is not run
-    ''' in parallel.
-    ''' </summary>
     Public WithEvents TimIOM As System.Windows.Forms.Timer
     Public WithEvents _Line2_3 As System.Windows.Forms.Label
     Public WithEvents Label33 As System.Windows.Forms.Label

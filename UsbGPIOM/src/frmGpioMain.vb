@@ -8,16 +8,9 @@ Partial Friend Class frmGpioMain
 
 #Region "変数定義"
 
-    ''' <summary>
-    ''' With Option Strict Off, wider values assigned to these Short fields narrow implicitly, and
-    ''' anything outside -32768..32767 throws OverflowException at run time. All four start at 0.
-    ''' </summary>
     Dim GpAdr As Short
     Dim OrgFlg As Short
     Dim SELBD As Short
-    ''' <summary>
-    ''' VB bounds are upper indices, so this holds 3 x 5 = 15 values, PTNUM(0..2, 0..4).
-    ''' </summary>
     Dim PTNUM(2, 4) As Short
 
 #End Region
