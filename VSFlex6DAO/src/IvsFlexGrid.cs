@@ -171,7 +171,7 @@ namespace VSFlex6DAO
         void set_ColHidden(int Col, [In] bool pVal);
         [DispId(0xaf)]
         void GetMergedRange(int Row, int Col, ref int R1, ref int C1, ref int R2, ref int C2);
-        [TypeLibFunc(0x40), DispId(-552)]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden), DispId(-552)]
         void About();
     }
 

@@ -4,7 +4,7 @@ namespace VSFlex6DAO
     using System.Runtime.CompilerServices;
     using System.Runtime.InteropServices;
 
-    [ComImport, Guid("C5DE3F85-3376-11D2-BAA4-04F205C10000"), TypeLibType((short) 0x1040)]
+    [ComImport, Guid("C5DE3F85-3376-11D2-BAA4-04F205C10000"), TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IvsFlexString
     {
         [DispId(7), MethodImpl(MethodImplOptions.InternalCall), SpecialName]
@@ -23,7 +23,7 @@ namespace VSFlex6DAO
         string get_TagString([Optional, MarshalAs(UnmanagedType.Struct)] object TagIndex);
         [DispId(13), MethodImpl(MethodImplOptions.InternalCall), SpecialName]
         void set_TagString([Optional, MarshalAs(UnmanagedType.Struct)] object TagIndex, [In, MarshalAs(UnmanagedType.BStr)] string pVal);
-        [DispId(-552), MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc((short) 0x40)]
+        [DispId(-552), MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc(TypeLibFuncFlags.FHidden)]
         void About();
     }
 }

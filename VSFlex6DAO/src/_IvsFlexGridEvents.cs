@@ -4,7 +4,7 @@ namespace VSFlex6DAO
     using System.Runtime.CompilerServices;
     using System.Runtime.InteropServices;
 
-    [ComImport, InterfaceType(ComInterfaceType.InterfaceIsIDispatch), Guid("C5DE3F84-3376-11D2-BAA4-04F205C10000"), TypeLibType((short) 0x1000)]
+    [ComImport, InterfaceType(ComInterfaceType.InterfaceIsIDispatch), Guid("C5DE3F84-3376-11D2-BAA4-04F205C10000"), TypeLibType(TypeLibTypeFlags.FDispatchable)]
     public interface _IvsFlexGridEvents
     {
         [DispId(1), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
