@@ -2,7 +2,7 @@ Imports System.Drawing
 Imports System.Reflection
 
 ''' <summary>
-''' The window's jobs, run on the board's stand-in as a user runs them, in the order written.
+''' The window's commands, run on the board's stand-in as a user runs them, in the order written.
 ''' </summary>
 <TestCaseOrderer("UsbGPIOM.Tests.DeclarationOrderer", "UsbGPIOM.Tests")>
 Public Class ProgramTests
@@ -40,7 +40,7 @@ Public Class ProgramTests
 
 #End Region
 
-#Region "Jobs"
+#Region "Window commands"
 
     <Fact>
     Public Sub OpenTurnsCommOnAndMonitorsTheSelectedBlock()
@@ -157,7 +157,7 @@ Public Class ProgramTests
 
 #End Region
 
-#Region "Rules the jobs rest on"
+#Region "Rules the commands rest on"
 
     <Fact>
     Public Sub FittedNibblesEnableTheirHalfOfEachBlock()

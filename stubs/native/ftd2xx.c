@@ -1,6 +1,6 @@
 /* Stand-in for the FTDI D2XX driver (FTD2XX.DLL) and the USB GPIO board behind it, neither
    of which can be had here. It answers the calls UsbGPIOM makes, and plays the board for the
-   commands its jobs send: each command ends with CR, each reply is one line ending with CR.
+   commands its window sends: each command ends with CR, each reply is one line ending with CR.
    Inputs are wired to outputs, as with a loopback plug. Times are kept in 0.1 ms.
    Settings, read from the environment when they are used:
      FTD2XX_NO_BOARD  set: no board is plugged in, FT_OpenEx answers FT_DEVICE_NOT_FOUND
